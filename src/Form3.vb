@@ -7,7 +7,6 @@ Imports System
 Imports System.IO
 Imports System.Byte
 Imports System.Drawing.Image
-Imports System.Text.Encoding
 Imports System.Char
 Imports System.Threading.Timer
 Public Class Form3
