@@ -49,7 +49,6 @@ Public Class Form2
             SP1.DiscardInBuffer()
             SP1.RtsEnable = False
             SP1.DtrEnable = False
-            SP1.ReceivedBytesThreshold = 1
             ' ReadLine stops at the carriage return that ends each instrument reply.
             SP1.NewLine = vbCr
             Form1.Enabled = False

@@ -94,7 +94,6 @@ Public Class Form3
                 .DiscardInBuffer()
                 .RtsEnable = False
                 .DtrEnable = False
-                .ReceivedBytesThreshold = 1
                 ' Device replies are read up to this carriage return. The commands sent in
                 ' Timer1_Tick also end in byte 13.
                 .NewLine = Chr(13)

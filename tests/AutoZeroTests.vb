@@ -1,0 +1,47 @@
+Public Class AutoZeroTests
+
+    <Fact>
+    Public Sub ZeroSetsTheReadingAsTheNewZero()
+        Using device As New StandIn(), boxes As New BoxCloser()
+            device.OpenForm1().ButtonAutoZero.PerformClick()
+            Dim Form2 = QuaroTra.My.MyProject.Forms.Form2
+            Form2.ButtonSendZero.PerformClick()
+            Assert.Equal({"Auto Zero Is Complete!"}, boxes.Messages)
+            Assert.Equal("0.000", Form2.ZeroBox.Text)
+            SP1.Write("!001:SZ?" & vbCr)
+            Assert.Equal(AscW("+"c), SP1.ReadByte())
+            Assert.Equal("0.488", SP1.ReadLine())
+            Form2.Close()
+            QuaroTra.My.MyProject.Forms.Form1.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZeroWithNothingAnsweringShowsTheTimeout()
+        Using device As New StandIn(), boxes As New BoxCloser()
+            device.OpenForm1().ButtonAutoZero.PerformClick()
+            device.Pause()
+            Dim Form2 = QuaroTra.My.MyProject.Forms.Form2
+            Form2.ButtonSendZero.PerformClick()
+            Assert.Contains("timed out", Assert.Single(boxes.Messages))
+            Assert.Equal("", Form2.ZeroBox.Text)
+            Form2.Close()
+            QuaroTra.My.MyProject.Forms.Form1.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingForm2ClosesThePortAndEnablesForm1()
+        Using device As New StandIn(), boxes As New BoxCloser()
+            Dim Form1 = device.OpenForm1()
+            Form1.ButtonAutoZero.PerformClick()
+            Assert.True(SP1.IsOpen)
+            Assert.False(Form1.Enabled)
+            QuaroTra.My.MyProject.Forms.Form2.Close()
+            Assert.False(SP1.IsOpen)
+            Assert.True(Form1.Enabled)
+            Assert.Empty(boxes.Messages)
+            Form1.Close()
+        End Using
+    End Sub
+End Class
