@@ -67,37 +67,37 @@ Public Class Form2
         Try
             ' Clears leftover bytes so the first byte read belongs to the sys reply.
             SP1.DiscardInBuffer()
-            Do
-                sendZero3 = {33, 48, 48, 49, 58, 115, 121, 115, 63, 13}  '!001:sys?/cr SEND SYS COMMAND
+            sendZero3 = {33, 48, 48, 49, 58, 115, 121, 115, 63, 13}  '!001:sys?/cr SEND SYS COMMAND
 
-                SP1.Write(sendZero3, 0, 10)
-                delay(1000000)   ' give controller time to write to screen
-                TBS = 45  ' minus sign for negative numbers
-                TBX = 43  ' plus sign for positive numbers
-                ' ReadByte consumes the sign, so ReadLine returns only the digits and the sign is
-                ' reapplied below; any other byte resends the command.
+            SP1.Write(sendZero3, 0, 10)
+            delay(1000000)   ' give controller time to write to screen
+            TBS = 45  ' minus sign for negative numbers
+            TBX = 43  ' plus sign for positive numbers
+            ' ReadByte consumes the sign, so ReadLine returns only the digits and the sign is
+            ' reapplied below; any other byte is skipped until ReadByte times out.
+            Do
                 QQ = SP1.ReadByte()  ' find out whether the first byte is plus or minus
                 If QQ = TBS Then
-                    serialreadautozero = SP1.ReadLine()  ' + or - and the return number
+                    serialreadautozero = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)  ' + or - and the return number
                     serialreadautozero = serialreadautozero * (-1)  ' set negative number multiply by -1
                     Exit Do
                 ElseIf QQ = TBX Then
-                    serialreadautozero = SP1.ReadLine()  ' take in the whole number
+                    serialreadautozero = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)  ' take in the whole number
                     Exit Do
                 End If
             Loop
             delay(10000000)   ' give controller time to write to screen
             SP1.DiscardInBuffer()
+            sendZero2 = {33, 48, 48, 49, 58, 83, 90, 63, 13} ' !001:SZ?/cr Command to send to serial port
+            SP1.Write(sendZero2, 0, 9)
             Do
-                sendZero2 = {33, 48, 48, 49, 58, 83, 90, 63, 13} ' !001:SZ?/cr Command to send to serial port
-                SP1.Write(sendZero2, 0, 9)
                 QQ = SP1.ReadByte()  ' find out whether the first byte is plus or minus
                 If QQ = TBS Then
-                    serialreadautozero1 = SP1.ReadLine()
+                    serialreadautozero1 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     serialreadautozero1 = serialreadautozero1 * (-1)  ' set to negative number
                     Exit Do
                 ElseIf QQ = TBX Then
-                    serialreadautozero1 = SP1.ReadLine()
+                    serialreadautozero1 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     Exit Do ' leave the loop
                 End If
             Loop
@@ -106,24 +106,24 @@ Public Class Form2
             ' 0.500 sends sz=0.488.
             serialreadautozero2 = serialreadautozero1 + serialreadautozero
             SP1.DiscardInBuffer()
-            SP1.Write("!001:sz=" & serialreadautozero2 & Chr(13))
+            SP1.Write("!001:sz=" & serialreadautozero2.ToString(Globalization.CultureInfo.InvariantCulture) & Chr(13))
 
             delay(1000000)  ' give controller time to write to screen
             Application.DoEvents()
             MessageBox.Show("Auto Zero Is Complete!", "GP:50 Auto Zero")
             SP1.DiscardOutBuffer()
             SP1.DiscardInBuffer()
+            sendZero1 = {33, 48, 48, 49, 58, 115, 121, 115, 63, 13} '!001:sys?/cr SEND SYS READBACK COMMAND
+            SP1.Write(sendZero1, 0, 10)
             Do
-                sendZero1 = {33, 48, 48, 49, 58, 115, 121, 115, 63, 13} '!001:sys?/cr SEND SYS READBACK COMMAND
-                SP1.Write(sendZero1, 0, 10)
                 QQ = SP1.ReadByte()
                 If QQ = TBS Then
-                    serialreadautozero3 = Decimal.Parse(SP1.ReadLine()) ' GET THE SYSTEM READBACK
+                    serialreadautozero3 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) ' GET THE SYSTEM READBACK
                     ' Math.Round on Decimal rounds halves to even, so 0.0125 shows as 0.012.
                     ZeroBox.Text = (Decimal.Parse(Math.Round(serialreadautozero3 * -1, 3)))
                     Exit Do
                 ElseIf QQ = TBX Then
-                    serialreadautozero3 = Decimal.Parse(SP1.ReadLine()) ' GET THE SYSTEM READBACK
+                    serialreadautozero3 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) ' GET THE SYSTEM READBACK
                     ZeroBox.Text = (Decimal.Parse(Math.Round(serialreadautozero3, 3)))
                     Exit Do
                 End If

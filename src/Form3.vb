@@ -121,7 +121,6 @@ Public Class Form3
             SP1.DiscardInBuffer() 'Discards the input buffer to clear old readings
             If RadioButtonPressure.Checked Then 'Checks if radio button for pressure has been clicked
 
-Repeat1:
                 Dim data1() As Byte
                 'Sends '!001:sys?' followed by a carriage return
                 data1 = {CByte(33), CByte(48), CByte(48), CByte(49), CByte(58), CByte(115), CByte(121), CByte(115), CByte(63), CByte(13)}
@@ -130,21 +129,22 @@ Repeat1:
                 Dim plus1 As Byte = CByte(43)
                 ' ReadByte blocks for up to ReadTimeout, which is 1500 ms. If no byte arrives, a
                 ' TimeoutException goes to the Catch, and that stops the timer.
+Repeat1:
                 QQ = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
                 If QQ = dash1 Then 'If is the - dash
                     ' The sign byte has already been taken, so ReadLine returns only the magnitude
                     ' up to the carriage return set as NewLine. The value is negated below when
                     ' the sign was a dash.
-                    serialReadpress = Decimal.Parse(SP1.ReadLine()) 'Reads datastream until newline character is received and saves the value as a decimal
+                    serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
                     ' Pressure is rounded to 3 decimals and temperature to 2. For example, "-"
                     ' followed by "12.34567" plots -12.346.
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress * -1, 3))))) 'Writes the value to the chart
                     ' Each line holds the value, the time of day, a tab and the reading type.
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress * -1, 3))) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine) 'Appends the value to the data log in the format: Pressure, Time, Reading type
+                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress * -1, 3))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine) 'Appends the value to the data log in the format: Pressure, Time, Reading type
                 ElseIf QQ = plus1 Then 'If is the + sign
-                    serialReadpress = Decimal.Parse(SP1.ReadLine())
+                    serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress, 3)))))
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress, 3))) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine)
+                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress, 3))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine)
                 Else
                     GoTo Repeat1 'Loops until a sign is sent
                 End If
@@ -153,22 +153,22 @@ Repeat1:
             ' request is sent per tick.
             If RadioButtonTemp.Checked Then 'Checks if radio button for temperature has been clicked
 
-Repeat2:
                 Dim data2() As Byte
                 'Sends '!001:temp?' followed by a carriage return
                 data2 = {CByte(33), CByte(48), CByte(48), CByte(49), CByte(58), CByte(116), CByte(101), CByte(109), CByte(112), CByte(63), CByte(13)}
                 SP1.Write(data2, 0, 11)
                 Dim dash2 As Byte = CByte(45)
                 Dim plus2 As Byte = CByte(43)
+Repeat2:
                 QQ = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
                 If QQ = dash2 Then 'If is the - dash
-                    serialReadtemp = Decimal.Parse(SP1.ReadLine()) 'Reads datastream until newline character is received and saves the value as a decimal
+                    serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp * -1, 2))))) 'Writes the value to the chart
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp * -1, 2))) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine) 'Appends the value to the data log in the format: Temperature, Time, Reading type
+                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp * -1, 2))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine) 'Appends the value to the data log in the format: Temperature, Time, Reading type
                 ElseIf QQ = plus2 Then 'If is the + sign
-                    serialReadtemp = Decimal.Parse(SP1.ReadLine())
+                    serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp, 2)))))
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp, 2))) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine)
+                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp, 2))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine)
                 Else
                     GoTo Repeat2 'Loops until a sign is sent
                 End If

@@ -32,9 +32,12 @@ Public Class ChartingTests
         QuaroTra.My.MyProject.Forms.Form1.Close()
     End Sub
 
-    <Fact>
-    Public Sub PressureTicksChartAndLogToTheNextFreeLog()
-        Using device As New StandIn(), boxes As New BoxCloser()
+    ''' <summary>The device's dot is read, and logged, as a dot whatever the PC's culture.</summary>
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("de-DE")>
+    Public Sub PressureTicksChartAndLogToTheNextFreeLog(culture As String)
+        Using device As New StandIn(), boxes As New BoxCloser(), onThePC As New CultureScope(culture)
             Dim Form3 = OpenForm3(device)
             TicksUntil(Function() Points(Form3).Count >= 3)
             Assert.All(Points(Form3), Sub(p) Assert.Equal(-0.012, p.YValues(0)))
@@ -55,6 +58,22 @@ Public Class ChartingTests
             TicksUntil(Function() File.ReadAllText("C:\DRAVETIX\Data_1.txt").Contains("Temperature"))
             Assert.Matches("^21\.46,[^,]+,\tTemperature$", File.ReadAllLines("C:\DRAVETIX\Data_1.txt").Last())
             Assert.Equal(21.46, Points(Form3).Last().YValues(0))
+            CloseForms(Form3)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnsignedPressureAndTemperatureRepliesEndInTheTimeout()
+        Using device As New StandIn("ERR"), boxes As New BoxCloser()
+            Dim Form3 = OpenForm3(device)
+            TicksUntil(Function() boxes.Messages.Count = 1)
+            Form3.RadioButtonTemp.Checked = True
+            Form3.ButtonStopChart.PerformClick()
+            TicksUntil(Function() boxes.Messages.Count = 2)
+            Assert.Equal(2, boxes.Messages.Count)
+            Assert.All(boxes.Messages, Sub(m) Assert.Contains("timed out", m))
+            Assert.False(Form3.Timer1.Enabled)
+            Assert.Empty(Points(Form3))
             CloseForms(Form3)
         End Using
     End Sub

@@ -2,6 +2,7 @@
 ' pseudo-terminal, links it at the path given as the first argument, so that the path can be
 ' picked as the port in Form1, and answers the commands that Form2 and Form3 send:
 '   mono GP50.exe <port path> [pressure, default 0.488] [temperature, default 21.50]
+' A pressure that is not a number, such as ERR, is sent as it is, unsigned, to every query.
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -19,9 +20,10 @@ Module GP50
     Dim pressure As Decimal = 0.488D
     Dim temperature As Decimal = 21.50D
     Dim zero As Decimal = 0.500D
+    Dim errorReply As String
 
     Function Main(args As String()) As Integer
-        If args.Length > 1 Then pressure = Decimal.Parse(args(1), CultureInfo.InvariantCulture)
+        If args.Length > 1 AndAlso Not Decimal.TryParse(args(1), NumberStyles.Number, CultureInfo.InvariantCulture, pressure) Then errorReply = args(1)
         If args.Length > 2 Then temperature = Decimal.Parse(args(2), CultureInfo.InvariantCulture)
         Dim master = posix_openpt(2 Or &H100)  ' O_RDWR | O_NOCTTY
         If master < 0 OrElse grantpt(master) <> 0 OrElse unlockpt(master) <> 0 Then
@@ -69,6 +71,7 @@ Module GP50
                 If command.StartsWith("!001:sz=") Then zero = Decimal.Parse(command.Substring(8), CultureInfo.InvariantCulture)
                 Return Nothing
         End Select
+        If errorReply IsNot Nothing Then Return Encoding.ASCII.GetBytes(errorReply & vbCr)
         Return Encoding.ASCII.GetBytes(If(value < 0, "-", "+") & Math.Abs(value).ToString(CultureInfo.InvariantCulture) & vbCr)
     End Function
 End Module
