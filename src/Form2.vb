@@ -22,7 +22,7 @@ Public Class Form2
     Dim BRx(256) As Byte
     Dim stopClickPress As Boolean = False
     Dim stopClickTemp As Boolean = False
-    Dim QQ As Byte
+    Dim signByte As Byte
     Dim QQQ As Byte
     Dim radio1 As Boolean = False
 
@@ -62,7 +62,7 @@ Public Class Form2
         Dim sendZero1() As Byte
         Dim sendZero2() As Byte
         Dim sendZero3() As Byte
-        Dim TBS, TBX As Byte
+        Dim dash, plus As Byte
 
         Try
             ' Clears leftover bytes so the first byte read belongs to the sys reply.
@@ -71,17 +71,17 @@ Public Class Form2
 
             SP1.Write(sendZero3, 0, 10)
             delay(1000000)   ' give controller time to write to screen
-            TBS = 45  ' minus sign for negative numbers
-            TBX = 43  ' plus sign for positive numbers
+            dash = 45  ' minus sign for negative numbers
+            plus = 43  ' plus sign for positive numbers
             ' ReadByte consumes the sign, so ReadLine returns only the digits and the sign is
             ' reapplied below; any other byte is skipped until ReadByte times out.
             Do
-                QQ = SP1.ReadByte()  ' find out whether the first byte is plus or minus
-                If QQ = TBS Then
+                signByte = SP1.ReadByte()  ' find out whether the first byte is plus or minus
+                If signByte = dash Then
                     serialreadautozero = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)  ' + or - and the return number
                     serialreadautozero = serialreadautozero * (-1)  ' set negative number multiply by -1
                     Exit Do
-                ElseIf QQ = TBX Then
+                ElseIf signByte = plus Then
                     serialreadautozero = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)  ' take in the whole number
                     Exit Do
                 End If
@@ -91,12 +91,12 @@ Public Class Form2
             sendZero2 = {33, 48, 48, 49, 58, 83, 90, 63, 13} ' !001:SZ?/cr Command to send to serial port
             SP1.Write(sendZero2, 0, 9)
             Do
-                QQ = SP1.ReadByte()  ' find out whether the first byte is plus or minus
-                If QQ = TBS Then
+                signByte = SP1.ReadByte()  ' find out whether the first byte is plus or minus
+                If signByte = dash Then
                     serialreadautozero1 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     serialreadautozero1 = serialreadautozero1 * (-1)  ' set to negative number
                     Exit Do
-                ElseIf QQ = TBX Then
+                ElseIf signByte = plus Then
                     serialreadautozero1 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     Exit Do ' leave the loop
                 End If
@@ -116,13 +116,13 @@ Public Class Form2
             sendZero1 = {33, 48, 48, 49, 58, 115, 121, 115, 63, 13} '!001:sys?/cr SEND SYS READBACK COMMAND
             SP1.Write(sendZero1, 0, 10)
             Do
-                QQ = SP1.ReadByte()
-                If QQ = TBS Then
+                signByte = SP1.ReadByte()
+                If signByte = dash Then
                     serialreadautozero3 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) ' GET THE SYSTEM READBACK
                     ' Math.Round on Decimal rounds halves to even, so 0.0125 shows as 0.012.
                     ZeroBox.Text = (Decimal.Parse(Math.Round(serialreadautozero3 * -1, 3)))
                     Exit Do
-                ElseIf QQ = TBX Then
+                ElseIf signByte = plus Then
                     serialreadautozero3 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) ' GET THE SYSTEM READBACK
                     ZeroBox.Text = (Decimal.Parse(Math.Round(serialreadautozero3, 3)))
                     Exit Do

@@ -12,7 +12,7 @@ Imports System.Threading.Timer
 Public Class Form3
     Dim pressureSeries As New System.Windows.Forms.DataVisualization.Charting.Series
     Dim time As String
-    Dim QQ As Byte
+    Dim signByte As Byte
     Dim port_name() As String
     Dim i As Integer
     Dim j As Integer
@@ -130,8 +130,8 @@ Public Class Form3
                 ' ReadByte blocks for up to ReadTimeout, which is 1500 ms. If no byte arrives, a
                 ' TimeoutException goes to the Catch, and that stops the timer.
 Repeat1:
-                QQ = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
-                If QQ = dash1 Then 'If is the - dash
+                signByte = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
+                If signByte = dash1 Then 'If is the - dash
                     ' The sign byte has already been taken, so ReadLine returns only the magnitude
                     ' up to the carriage return set as NewLine. The value is negated below when
                     ' the sign was a dash.
@@ -141,7 +141,7 @@ Repeat1:
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress * -1, 3))))) 'Writes the value to the chart
                     ' Each line holds the value, the time of day, a tab and the reading type.
                     System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress * -1, 3))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine) 'Appends the value to the data log in the format: Pressure, Time, Reading type
-                ElseIf QQ = plus1 Then 'If is the + sign
+                ElseIf signByte = plus1 Then 'If is the + sign
                     serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress, 3)))))
                     System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress, 3))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine)
@@ -160,12 +160,12 @@ Repeat1:
                 Dim dash2 As Byte = CByte(45)
                 Dim plus2 As Byte = CByte(43)
 Repeat2:
-                QQ = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
-                If QQ = dash2 Then 'If is the - dash
+                signByte = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
+                If signByte = dash2 Then 'If is the - dash
                     serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp * -1, 2))))) 'Writes the value to the chart
                     System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp * -1, 2))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine) 'Appends the value to the data log in the format: Temperature, Time, Reading type
-                ElseIf QQ = plus2 Then 'If is the + sign
+                ElseIf signByte = plus2 Then 'If is the + sign
                     serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                     Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp, 2)))))
                     System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp, 2))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine)
