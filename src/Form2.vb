@@ -120,11 +120,11 @@ Public Class Form2
                 If signByte = dash Then
                     serialreadautozero3 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) ' GET THE SYSTEM READBACK
                     ' Math.Round on Decimal rounds halves to even, so 0.0125 shows as 0.012.
-                    ZeroBox.Text = (Decimal.Parse(Math.Round(serialreadautozero3 * -1, 3)))
+                    ZeroBox.Text = Math.Round(serialreadautozero3 * -1, 3)
                     Exit Do
                 ElseIf signByte = plus Then
                     serialreadautozero3 = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) ' GET THE SYSTEM READBACK
-                    ZeroBox.Text = (Decimal.Parse(Math.Round(serialreadautozero3, 3)))
+                    ZeroBox.Text = Math.Round(serialreadautozero3, 3)
                     Exit Do
                 End If
 

@@ -123,14 +123,14 @@ Public Class Form3
 
                 Dim data1() As Byte
                 'Sends '!001:sys?' followed by a carriage return
-                data1 = {CByte(33), CByte(48), CByte(48), CByte(49), CByte(58), CByte(115), CByte(121), CByte(115), CByte(63), CByte(13)}
+                data1 = {33, 48, 48, 49, 58, 115, 121, 115, 63, 13}
                 SP1.Write(data1, 0, 10)
-                Dim dash1 As Byte = CByte(45)
-                Dim plus1 As Byte = CByte(43)
+                Dim dash1 As Byte = 45
+                Dim plus1 As Byte = 43
                 ' ReadByte blocks for up to ReadTimeout, which is 1500 ms. If no byte arrives, a
                 ' TimeoutException goes to the Catch, and that stops the timer.
 Repeat1:
-                signByte = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
+                signByte = SP1.ReadByte() 'Reads the serial datastream. The first value sent is the sign
                 If signByte = dash1 Then 'If is the - dash
                     ' The sign byte has already been taken, so ReadLine returns only the magnitude
                     ' up to the carriage return set as NewLine. The value is negated below when
@@ -138,13 +138,13 @@ Repeat1:
                     serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
                     ' Pressure is rounded to 3 decimals and temperature to 2. For example, "-"
                     ' followed by "12.34567" plots -12.346.
-                    Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress * -1, 3))))) 'Writes the value to the chart
+                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress * -1, 3))) 'Writes the value to the chart
                     ' Each line holds the value, the time of day, a tab and the reading type.
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress * -1, 3))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine) 'Appends the value to the data log in the format: Pressure, Time, Reading type
+                    System.IO.File.AppendAllText(Filename, Math.Round(serialReadpress * -1, 3).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine) 'Appends the value to the data log in the format: Pressure, Time, Reading type
                 ElseIf signByte = plus1 Then 'If is the + sign
                     serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
-                    Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress, 3)))))
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadpress, 3))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine)
+                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress, 3)))
+                    System.IO.File.AppendAllText(Filename, Math.Round(serialReadpress, 3).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine)
                 Else
                     GoTo Repeat1 'Loops until a sign is sent
                 End If
@@ -155,20 +155,20 @@ Repeat1:
 
                 Dim data2() As Byte
                 'Sends '!001:temp?' followed by a carriage return
-                data2 = {CByte(33), CByte(48), CByte(48), CByte(49), CByte(58), CByte(116), CByte(101), CByte(109), CByte(112), CByte(63), CByte(13)}
+                data2 = {33, 48, 48, 49, 58, 116, 101, 109, 112, 63, 13}
                 SP1.Write(data2, 0, 11)
-                Dim dash2 As Byte = CByte(45)
-                Dim plus2 As Byte = CByte(43)
+                Dim dash2 As Byte = 45
+                Dim plus2 As Byte = 43
 Repeat2:
-                signByte = CByte(SP1.ReadByte()) 'Reads the serial datastream. The first value sent is the sign
+                signByte = SP1.ReadByte() 'Reads the serial datastream. The first value sent is the sign
                 If signByte = dash2 Then 'If is the - dash
                     serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
-                    Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp * -1, 2))))) 'Writes the value to the chart
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp * -1, 2))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine) 'Appends the value to the data log in the format: Temperature, Time, Reading type
+                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp * -1, 2))) 'Writes the value to the chart
+                    System.IO.File.AppendAllText(Filename, Math.Round(serialReadtemp * -1, 2).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine) 'Appends the value to the data log in the format: Temperature, Time, Reading type
                 ElseIf signByte = plus2 Then 'If is the + sign
                     serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
-                    Decimal.Parse(CStr(pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp, 2)))))
-                    System.IO.File.AppendAllText(Filename, Decimal.Parse(CStr(Math.Round(serialReadtemp, 2))).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine)
+                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp, 2)))
+                    System.IO.File.AppendAllText(Filename, Math.Round(serialReadtemp, 2).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine)
                 Else
                     GoTo Repeat2 'Loops until a sign is sent
                 End If
