@@ -40,24 +40,20 @@ Public Class Form4
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
         ' Label4 carries ContextMenuStrip4, which holds this item, so the menu copies the value it
         ' was opened on.
-        Dim Selection As String = Label4.Text
         ' Clipboard.SetText rejects an empty string, so every copied label must keep non-empty
         ' text.
-        Clipboard.SetText(Selection)
+        Clipboard.SetText(Label4.Text)
     End Sub
 
     Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem1.Click
-        Dim Selection As String = Label5.Text
-        Clipboard.SetText(Selection)
+        Clipboard.SetText(Label5.Text)
     End Sub
 
     Private Sub CopyToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem2.Click
-        Dim Selection As String = Label6.Text
-        Clipboard.SetText(Selection)
+        Clipboard.SetText(Label6.Text)
     End Sub
 
     Private Sub CopyToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem3.Click
-        Dim Selection As String = Label7.Text
-        Clipboard.SetText(Selection)
+        Clipboard.SetText(Label7.Text)
     End Sub
 End Class
