@@ -10,7 +10,7 @@ Imports System.Drawing.Image
 Imports System.Char
 Imports System.Threading.Timer
 Public Class Form3
-    Dim pressureSeries As New System.Windows.Forms.DataVisualization.Charting.Series
+    Dim outputSeries As New System.Windows.Forms.DataVisualization.Charting.Series
     Dim time As String
     Dim signByte As Byte
     Dim port_name() As String
@@ -35,9 +35,9 @@ Public Class Form3
     Dim stopClickTemp As Boolean = False
     Dim QQQ As Byte
     Dim radio1 As Boolean = False
-    Dim C As String = "C:\DRAVETIX\Data_{0}.txt"
+    Dim FilenameFormat As String = "C:\DRAVETIX\Data_{0}.txt"
     Dim Filename As String = ""
-    Dim G As Integer = 0
+    Dim FileNumber As Integer = 0
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -52,12 +52,12 @@ Public Class Form3
                 IO.Directory.CreateDirectory("C:\DRAVETIX")
             End If
 
-            Filename = String.Format(C, G)
+            Filename = String.Format(FilenameFormat, FileNumber)
             ' The first free index is used. For example, if Data_0.txt and Data_1.txt exist, the
             ' log becomes Data_2.txt.
             Do While My.Computer.FileSystem.FileExists(Filename) 'Checks directory for existing .txt files so no data is overwritten
-                G += 1
-                Filename = String.Format(C, G)
+                FileNumber += 1
+                Filename = String.Format(FilenameFormat, FileNumber)
             Loop
             ' After the loop the name is free, so an empty log file is created here.
             If File.Exists(Filename) = False Then 'Creates a new data log if the string Filename doesn't exist in the directory
@@ -66,13 +66,13 @@ Public Class Form3
             End If
             ' This removes the designer's Series1 so that only the "Output" series is drawn.
             Chart1.Series.Clear() 'Clears the chart so a new series is created
-            pressureSeries.Name = "Output" 'Chart series name
-            pressureSeries.ChartType = DataVisualization.Charting.SeriesChartType.Line 'Series type
-            Chart1.Series.Add(pressureSeries) 'Add series to chart
-            pressureSeries.XValueType = time 'Sets the x-axis value type
+            outputSeries.Name = "Output" 'Chart series name
+            outputSeries.ChartType = DataVisualization.Charting.SeriesChartType.Line 'Series type
+            Chart1.Series.Add(outputSeries) 'Add series to chart
+            outputSeries.XValueType = time 'Sets the x-axis value type
 
-            pressureSeries.BorderWidth = 5 'Sets the line thickness on the chart
-            pressureSeries.Color = Drawing.Color.Red 'Sets the color of the chart line
+            outputSeries.BorderWidth = 5 'Sets the line thickness on the chart
+            outputSeries.Color = Drawing.Color.Red 'Sets the color of the chart line
             ' SerialPort does not allow PortName to be changed while the port is open, so any open
             ' port is closed first.
             If SP1.IsOpen Then SP1.Close() 'Closes COM port if its already open
@@ -138,12 +138,12 @@ Repeat1:
                     serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
                     ' Pressure is rounded to 3 decimals and temperature to 2. For example, "-"
                     ' followed by "12.34567" plots -12.346.
-                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress * -1, 3))) 'Writes the value to the chart
+                    outputSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress * -1, 3))) 'Writes the value to the chart
                     ' Each line holds the value, the time of day, a tab and the reading type.
                     System.IO.File.AppendAllText(Filename, Math.Round(serialReadpress * -1, 3).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine) 'Appends the value to the data log in the format: Pressure, Time, Reading type
                 ElseIf signByte = plus1 Then 'If is the + sign
                     serialReadpress = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
-                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress, 3)))
+                    outputSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadpress, 3)))
                     System.IO.File.AppendAllText(Filename, Math.Round(serialReadpress, 3).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Pressure" & vbNewLine)
                 Else
                     GoTo Repeat1 'Loops until a sign is sent
@@ -163,11 +163,11 @@ Repeat2:
                 signByte = SP1.ReadByte() 'Reads the serial datastream. The first value sent is the sign
                 If signByte = dash2 Then 'If is the - dash
                     serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture) 'Reads datastream until newline character is received and saves the value as a decimal
-                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp * -1, 2))) 'Writes the value to the chart
+                    outputSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp * -1, 2))) 'Writes the value to the chart
                     System.IO.File.AppendAllText(Filename, Math.Round(serialReadtemp * -1, 2).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine) 'Appends the value to the data log in the format: Temperature, Time, Reading type
                 ElseIf signByte = plus2 Then 'If is the + sign
                     serialReadtemp = Decimal.Parse(SP1.ReadLine(), Globalization.CultureInfo.InvariantCulture)
-                    pressureSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp, 2)))
+                    outputSeries.Points.AddY(Convert.ToDouble(Math.Round(serialReadtemp, 2)))
                     System.IO.File.AppendAllText(Filename, Math.Round(serialReadtemp, 2).ToString(Globalization.CultureInfo.InvariantCulture) & "," & TimeOfDay & "," & vbTab & "Temperature" & vbNewLine)
                 Else
                     GoTo Repeat2 'Loops until a sign is sent
