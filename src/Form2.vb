@@ -106,7 +106,7 @@ Public Class Form2
             ' 0.500 sends sz=0.488.
             serialreadautozero2 = serialreadautozero1 + serialreadautozero
             SP1.DiscardInBuffer()
-            SP1.Write("!001:sz=" & serialreadautozero2.ToString(Globalization.CultureInfo.InvariantCulture) & Chr(13))
+            SP1.Write("!001:sz=" & serialreadautozero2.ToString(Globalization.CultureInfo.InvariantCulture) & vbCr)
 
             delay(1000000)  ' give controller time to write to screen
             Application.DoEvents()

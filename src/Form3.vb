@@ -96,7 +96,7 @@ Public Class Form3
                 .DtrEnable = False
                 ' Device replies are read up to this carriage return. The commands sent in
                 ' Timer1_Tick also end in byte 13.
-                .NewLine = Chr(13)
+                .NewLine = vbCr
             End With
             Timer1.Interval = Convert.ToInt32(NumericUpDownChart.Value) 'Sets the initial loop time to a value set in NumericUpDownChart
             Timer1.Enabled = True 'Enables the timer
